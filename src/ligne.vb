@@ -1,0 +1,56 @@
+Public Class ligne
+    Private numligne As Integer
+    ''' <summary>
+    ''' Nine slots, indexes 0 to 8; setmescellules replaces this array reference rather than copying
+    ''' the cells.
+    ''' </summary>
+    Private Mescellules(8) As cellule
+
+    Public Sub New()
+    End Sub
+
+    Public Sub setnumligne(ByVal Unnum As Integer)
+        numligne = Unnum
+    End Sub
+    Public Sub setmescellules(ByVal tabcellules As cellule())
+
+        Mescellules = tabcellules
+    End Sub
+    Public Function getligne() As Integer
+        Return numligne
+    End Function
+    Public Function getlacellule(ByVal index As Integer) As cellule
+
+        Return Mescellules(index)
+
+    End Function
+    ''' <summary>
+    ''' Returns False on the first pair of equal nonzero values; empty cells (zero) never conflict.
+    ''' All nine entries must be set, or this throws.
+    ''' </summary>
+    Public Function verifligne() As Boolean
+
+        Dim i, j, val As Integer
+        Dim ok As Boolean
+
+        i = 0
+        ok = True
+        val = 0 ' on utilise la variable i pour parcourir les cellules de la ligne
+        ' on compare chaque cellule aux autres cellules de la ligne
+        Do While i < 9 And ok
+
+            val = Mescellules(i).getmavaleur
+
+            j = i + 1
+            ' Starting at i + 1 checks each pair once.
+            Do While j < 9 And ok
+                If (val = Mescellules(j).getmavaleur) And (val <> 0) Then
+                    ok = False
+                End If
+                j += 1
+            Loop
+            i += 1
+        Loop
+        Return ok
+    End Function
+End Class
