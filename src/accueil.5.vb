@@ -7,13 +7,13 @@ Partial Friend Class accueil
         For k = 0 To 8
             j = k + 1
             leslignes(k) = New ligne
-            leslignes(k).c(j)
+            leslignes(k).setnumligne(j)
         Next
         ' Columns follow the same rule, with column slot k passed k + 1.
         For k = 0 To 8
             j = k + 1
             lescolonnes(k) = New colonne
-            lescolonnes(k).b(j)
+            lescolonnes(k).setnumcolonne(j)
         Next
 
         For k = 0 To 8
@@ -54,87 +54,87 @@ Partial Friend Class accueil
         For j = 0 To 8
             For i = 0 To 2
                 For k = 0 To 2
-                    lescellules1(j).a(leslignes(i), lescolonnes(k))
+                    lescellules1(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
 
-        lesregions(0).d(0, lescellules1)
+        lesregions(0).setregion(0, lescellules1)
 
         For j = 0 To 8
             For i = 0 To 2
                 For k = 3 To 5
-                    lescellules2(j).a(leslignes(i), lescolonnes(k))
+                    lescellules2(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(1).d(1, lescellules2)
+        lesregions(1).setregion(1, lescellules2)
 
 
         For j = 0 To 8
             For i = 0 To 2
                 For k = 6 To 8
-                    lescellules3(j).a(leslignes(i), lescolonnes(k))
+                    lescellules3(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(2).d(2, lescellules3)
+        lesregions(2).setregion(2, lescellules3)
 
         For j = 0 To 8
             For i = 3 To 5
                 For k = 0 To 2
-                    lescellules4(j).a(leslignes(i), lescolonnes(k))
+                    lescellules4(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(3).d(3, lescellules4)
+        lesregions(3).setregion(3, lescellules4)
 
         For j = 0 To 8
             For i = 3 To 5
                 For k = 3 To 5
-                    lescellules5(j).a(leslignes(i), lescolonnes(k))
+                    lescellules5(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(4).d(4, lescellules5)
+        lesregions(4).setregion(4, lescellules5)
 
 
         For j = 0 To 8
             For i = 3 To 5
                 For k = 6 To 8
-                    lescellules6(j).a(leslignes(i), lescolonnes(k))
+                    lescellules6(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(5).d(5, lescellules6)
+        lesregions(5).setregion(5, lescellules6)
 
 
         For j = 0 To 8
             For i = 6 To 8
                 For k = 0 To 2
-                    lescellules7(j).a(leslignes(i), lescolonnes(k))
+                    lescellules7(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(6).d(6, lescellules7)
+        lesregions(6).setregion(6, lescellules7)
 
         For j = 0 To 8
             For i = 6 To 8
                 For k = 3 To 5
-                    lescellules8(j).a(leslignes(i), lescolonnes(k))
+                    lescellules8(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(7).d(7, lescellules8)
+        lesregions(7).setregion(7, lescellules8)
 
         For j = 0 To 8
             For i = 6 To 8
                 For k = 6 To 8
-                    lescellules9(j).a(leslignes(i), lescolonnes(k))
+                    lescellules9(j).setmaligneetmacolonne(leslignes(i), lescolonnes(k))
                 Next
             Next
         Next
-        lesregions(8).d(8, lescellules9)
+        lesregions(8).setregion(8, lescellules9)
 
         For k = 0 To 8
             lescellulesL1(k) = New cellule
