@@ -1,6 +1,17 @@
 Partial Friend Class accueil
     Inherits System.Windows.Forms.Form
 
+#Region " VerifCaractere "
+
+    'Vide la case si elle ne contient pas un seul chiffre de 1 à 9, puis vérifie la grille
+    Private Sub verifcaractere(ByVal cel As System.Windows.Forms.TextBox, ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+        If Not cel.Text Like "[1-9]" Then
+            cel.Text = ""
+        End If
+        verifgrille()
+    End Sub
+#End Region
+
 #Region " VerifGrille "
 
     'Vérifie que toutes les conditions sont remplies n'importe où
