@@ -312,13 +312,12 @@ Partial Friend Class accueil
 		' Reseeds the generator from the system timer on every call. The sequence therefore
 		' depends on when the function is called, not on earlier draws.
 		Randomize()
-		' Rnd with a positive argument yields a value from 0 up to, but not including, 1. Doubling
+		' Rnd yields a value from 0 up to, but not including, 1. Doubling
 		' that gives a value from 0 up to, but not including, 2, and Int truncates it to 0 or 1.
 		' For example, with nb = 40, a draw of 0.73 gives 1.46, then 1, and returns 39, while a
-		' draw of 0.20 gives 0.40, then 0, and returns 40. When Now.Second is 0, Rnd(0) repeats
-		' the most recent number instead of drawing a new one. CInt only converts the whole-number
+		' draw of 0.20 gives 0.40, then 0, and returns 40. CInt only converts the whole-number
 		' result back to Integer and never rounds a fraction here.
-		nb = CInt(nb - Int(Rnd(Now.Second) * 2))
+		nb = CInt(nb - Int(Rnd() * 2))
 		Return nb
 	End Function
 End Class

@@ -412,6 +412,8 @@ Partial Friend Class accueil
     Private Function choixcellulesaff()
         Dim vect(8) As Integer
 
+        ' Seeded once from the system timer, so each draw below is a new value of one sequence.
+        Randomize()
         For i = 0 To 8
             val = 0
 
@@ -419,10 +421,9 @@ Partial Friend Class accueil
             ' ordering of 1 to 9 with no repeats. For example, with vect starting 4, 7, a drawn 7
             ' is reset to 0 and drawn again.
             Do While val <= 0
-                Randomize()
                 ' Rnd returns a value in [0, 1), so Int(Rnd * 9) + 1 is always 1 to 9. For
                 ' example, 0.47 * 9 = 4.23 gives 4 + 1 = 5. That range matches Case 1 to 9 below.
-                val = Int(Rnd(Date.Now.Second) * 9) + 1
+                val = Int(Rnd() * 9) + 1
                 For j As Integer = 0 To i - 1
                     If vect(j) = val Then
                         val = 0
@@ -534,14 +535,14 @@ Partial Friend Class accueil
         initialiseur()
 
         val = 0
+        Randomize()
         For i = 0 To 8
             val = 0
 
             Do While val <= 0
                 ' This draws the same kind of ordering as choixcellulesaff. Here it gives digits,
                 ' not cell positions.
-                Randomize()
-                val = Int(Rnd(Date.Now.Second) * 9) + 1
+                val = Int(Rnd() * 9) + 1
                 For j As Integer = 0 To i - 1
                     If vect(j) = val Then
                         val = 0

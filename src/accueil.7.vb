@@ -295,12 +295,13 @@ Partial Class accueil
 
     ''' <summary>
     ''' ShowDialog is modal, so the main form takes no input until the help window is closed. A new
-    ''' window is created on each click.
+    ''' window is created on each click and disposed once it is closed.
     ''' </summary>
     Private Sub cmdaide_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdaide.Click
         Dim id As aide
         id = New aide
         id.ShowDialog()
+        id.Dispose()
         '''''''''''affiche la fentre d'aide'''''''''
     End Sub
 
