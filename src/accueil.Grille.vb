@@ -1,4 +1,3 @@
-Imports System.Windows.Forms.Form
 Partial Friend Class accueil
     Inherits System.Windows.Forms.Form
 

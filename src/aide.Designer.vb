@@ -1,5 +1,3 @@
-Imports System.Drawing.Font
-Imports System.Drawing.FontStyle
 Partial Class aide
     Inherits System.Windows.Forms.Form
 
