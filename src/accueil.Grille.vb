@@ -439,10 +439,10 @@ Partial Friend Class accueil
 
     End Function
     ''' <summary>
-    ''' cel is the block index 0 to 8. cel1 to cel9 are that block's text boxes in block cell order,
-    ''' so celN shows getlacellule(N - 1).
+    ''' numregion is the block index 0 to 8. cel1 to cel9 are that block's text boxes in block cell
+    ''' order, so celN shows getlacellule(N - 1).
     ''' </summary>
-    Private Sub affichagecellules(ByVal cel As Integer, ByVal niv As Integer, ByVal cel1 As System.Windows.Forms.TextBox, ByVal cel2 As System.Windows.Forms.TextBox, ByVal cel3 As System.Windows.Forms.TextBox, ByVal cel4 As System.Windows.Forms.TextBox, ByVal cel5 As System.Windows.Forms.TextBox, ByVal cel6 As System.Windows.Forms.TextBox, ByVal cel7 As System.Windows.Forms.TextBox, ByVal cel8 As System.Windows.Forms.TextBox, ByVal cel9 As System.Windows.Forms.TextBox)
+    Private Sub affichagecellules(ByVal numregion As Integer, ByVal niv As Integer, ByVal cel1 As System.Windows.Forms.TextBox, ByVal cel2 As System.Windows.Forms.TextBox, ByVal cel3 As System.Windows.Forms.TextBox, ByVal cel4 As System.Windows.Forms.TextBox, ByVal cel5 As System.Windows.Forms.TextBox, ByVal cel6 As System.Windows.Forms.TextBox, ByVal cel7 As System.Windows.Forms.TextBox, ByVal cel8 As System.Windows.Forms.TextBox, ByVal cel9 As System.Windows.Forms.TextBox)
         Dim vect(8) As Integer
         vect = choixcellulesaff()
         ' niv is passed ByVal, so replacing it with the cell count here leaves the caller's
@@ -454,42 +454,42 @@ Partial Friend Class accueil
         For i = 0 To niv
             Select Case vect(i)
                 Case 1
-                    cel1.Text() = lesregions(cel).getlacellule(0).getmavaleur()
+                    cel1.Text() = lesregions(numregion).getlacellule(0).getmavaleur()
                     ' Disabling the box locks a revealed value so the player cannot edit it.
                     cel1.Enabled = False
 
                 Case 2
-                    cel2.Text() = lesregions(cel).getlacellule(1).getmavaleur()
+                    cel2.Text() = lesregions(numregion).getlacellule(1).getmavaleur()
                     cel2.Enabled = False
 
                 Case 3
-                    cel3.Text() = lesregions(cel).getlacellule(2).getmavaleur()
+                    cel3.Text() = lesregions(numregion).getlacellule(2).getmavaleur()
                     cel3.Enabled = False
 
 
                 Case 4
-                    cel4.Text() = lesregions(cel).getlacellule(3).getmavaleur()
+                    cel4.Text() = lesregions(numregion).getlacellule(3).getmavaleur()
                     cel4.Enabled = False
 
                 Case 5
-                    cel5.Text() = lesregions(cel).getlacellule(4).getmavaleur()
+                    cel5.Text() = lesregions(numregion).getlacellule(4).getmavaleur()
                     cel5.Enabled = False
 
 
                 Case 6
-                    cel6.Text() = lesregions(cel).getlacellule(5).getmavaleur()
+                    cel6.Text() = lesregions(numregion).getlacellule(5).getmavaleur()
                     cel6.Enabled = False
 
                 Case 7
-                    cel7.Text() = lesregions(cel).getlacellule(6).getmavaleur()
+                    cel7.Text() = lesregions(numregion).getlacellule(6).getmavaleur()
                     cel7.Enabled = False
 
                 Case 8
-                    cel8.Text() = lesregions(cel).getlacellule(7).getmavaleur()
+                    cel8.Text() = lesregions(numregion).getlacellule(7).getmavaleur()
                     cel8.Enabled = False
 
                 Case 9
-                    cel9.Text() = lesregions(cel).getlacellule(8).getmavaleur()
+                    cel9.Text() = lesregions(numregion).getlacellule(8).getmavaleur()
                     cel9.Enabled = False
 
             End Select
