@@ -84,16 +84,17 @@ Public Class AccueilTests
     <Fact>
     Public Sub NouvellePartie_montre_les_chiffres_de_chaque_niveau()
         Dim niveaux = {f.difficulte0, f.difficulte1, f.difficulte2, f.difficulte3}
+        Dim lesgroupes = Groupes()
         For niveau = 0 To 3
             niveaux(niveau).Checked = True
             f.cmdnew.PerformClick()
-            For Each groupe In Groupes()
+            For Each groupe In lesgroupes
                 Dim montres = groupe.Where(Function(p) Boite(p(0), p(1)).Text <> "").ToList()
                 Assert.Equal(montres.Count, montres.Select(Function(p) Boite(p(0), p(1)).Text).Distinct().Count())
             Next
             For b = 0 To 8
                 Dim verrouilles = 0
-                For Each p In Groupes()(3 * b + 2)
+                For Each p In lesgroupes(3 * b + 2)
                     Dim cas = Boite(p(0), p(1))
                     If cas.Enabled Then
                         Assert.Equal("", cas.Text)
